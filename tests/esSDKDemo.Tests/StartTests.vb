@@ -4,6 +4,7 @@ Public Class StartTests
 
     <Fact> Sub MainShowsTheLoginWindowAndOpensTheDatabase()
         NewDatabase()
+        ' Closed here, so that only the login window's Load can open it again.
         myAccessConnection.Close()
         Dim seen As String = Nothing
         Using t As New Timer With {.Interval = 50}
