@@ -1,8 +1,6 @@
 ' Replacement for System.Data.OleDb's OleDbCommand, compiled in where there is no OLE DB: runs
 ' the SQL on the SQLite connection. Like OLE DB it binds parameters by position: each "?" or
 ' "@Name" marker takes the next value added, and the names play no part.
-Imports System.Text
-Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
 

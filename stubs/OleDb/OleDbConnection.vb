@@ -1,8 +1,5 @@
 ' Replacement for System.Data.OleDb's OleDbConnection, compiled in where there is no OLE DB: it
 ' opens the file that the connection string's Data Source names as an SQLite database.
-Imports System.Data.Common
-Imports System.IO
-Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
 

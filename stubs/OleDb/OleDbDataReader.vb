@@ -1,6 +1,5 @@
 ' Replacement for System.Data.OleDb's OleDbDataReader, compiled in where there is no OLE DB: reads
 ' the rows of an SQLite query.
-Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
 

@@ -2,10 +2,6 @@
 ' pad and no COM here: after StartSign the mouse drawn across the control makes the strokes.
 ' The strokes are kept as text, one stroke after another separated by ";", each a list of
 ' "x,y" points separated by spaces, in the control's own coordinates.
-Imports System.ComponentModel
-Imports System.Drawing.Imaging
-Imports System.IO
-Imports eSign3
 
 Namespace AxeSign3
 

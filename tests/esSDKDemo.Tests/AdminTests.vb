@@ -1,6 +1,3 @@
-Imports System.Drawing
-Imports System.IO
-
 Public Class AdminTests
 
     Private Shared Function Bmp(width As Integer, height As Integer) As Byte()

@@ -1,5 +1,3 @@
-Imports System.IO
-
 Public Class StartTests
 
     <Fact> Sub MainShowsTheLoginWindowAndOpensTheDatabase()

@@ -1,6 +1,3 @@
-Imports System.IO
-Imports Mono.Data.Sqlite
-
 ' Helpers of the tests: a new database where OpenDB looks for it, and the modal windows that the
 ' forms open, read and closed from a timer.
 Module Ui

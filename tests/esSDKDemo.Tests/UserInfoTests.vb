@@ -1,6 +1,3 @@
-Imports System.Drawing
-Imports System.IO
-
 Public Class UserInfoTests
 
     Private Shared Function Show(ParamArray statements As String()) As frmUserInfo
