@@ -73,6 +73,7 @@ Friend Class frmAdmin
             ' The stream stays open because Image.FromStream needs it for the life of the image.
             picSign.Image = Image.FromStream(stmSignature)
 		End If
+		userDetails.Close()
 	End Sub
 	
 	Private Sub ClearAll()

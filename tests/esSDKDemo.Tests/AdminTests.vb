@@ -33,6 +33,8 @@ Public Class AdminTests
                          {f.lblName.Text, f.lblSSN.Text, f.lbleMail.Text, f.lblPhoneNo.Text, f.lblAddress.Text, f.lblCreditCardNo.Text, f.lblExpirationDate.Text})
             Assert.Equal("5,5 60,30", f.IntegriSign1.GetSignData())
             Assert.Equal(New Size(213, 83), f.picSign.Image.Size)
+            ' Another copy of the program writes meanwhile: the lookup's reader must not keep the file locked.
+            Rows("INSERT INTO Login VALUES ('dan', 1, 'pw')")
 
             f.cmbUsers.SelectedIndex = 0
             Assert.False(f.fraUserDetails.Visible)
