@@ -224,6 +224,7 @@ Friend Class frmUserInfo
             IntegriSign1.OpenSign(sdr.Item("SignatureData").ToString)
 
         End If
+        sdr.Close()
     End Sub
 
 End Class

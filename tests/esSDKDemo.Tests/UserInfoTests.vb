@@ -54,6 +54,8 @@ Public Class UserInfoTests
                          {f.txtName.Text, f.txtSSN.Text, f.txteMail.Text, f.txtPhoneNo.Text, f.txtAddress1.Text, f.txtAddress2.Text,
                           f.txtCity.Text, f.txtState.Text, f.txtZip.Text, f.txtCountry.Text, f.txtCreditCardNo.Text, f.txtExpiryDate.Text})
             Assert.Equal("1,2 3,4", f.IntegriSign1.GetSignData())
+            ' Another copy of the program writes meanwhile: Load's reader must not keep the file locked.
+            Rows("INSERT INTO Login VALUES ('dan', 1, 'pw')")
         End Using
     End Sub
 
