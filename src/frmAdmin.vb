@@ -70,6 +70,7 @@ Friend Class frmAdmin
             bytSignatureImageBinary = userDetails("SignatureImageBinary")
             Dim stmSignature As New MemoryStream(bytSignatureImageBinary.Length)
             stmSignature.Write(bytSignatureImageBinary, 0, bytSignatureImageBinary.Length)
+            stmSignature.Position = 0
             ' The stream stays open because Image.FromStream needs it for the life of the image.
             picSign.Image = Image.FromStream(stmSignature)
 		End If
