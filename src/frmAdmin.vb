@@ -40,6 +40,7 @@ Friend Class frmAdmin
                 cmbUsers.Items.Add(strUser)
 			Loop
 		End If
+		objUsers.Close()
 		' Setting the index raises SelectedIndexChanged, which takes the placeholder branch and
 		' runs ClearAll.
 		cmbUsers.SelectedIndex = 0
