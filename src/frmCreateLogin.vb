@@ -63,6 +63,7 @@ cmd_Err:
                 cmbUserType.Items.Add(rDataReader("User_Type").ToString)
             End While
         End If
+        rDataReader.Close()
         If cmbUserType.Items.Count > 0 Then
             cmbUserType.SelectedIndex = 0
         End If
