@@ -35,12 +35,14 @@ Friend Class frmLogin
         If dataReaderStatus.HasRows() Then
             Call dataReaderStatus.Read()
             If dataReaderStatus.Item("Password").ToString() <> Trim(txtPassword.Text) Then
+                dataReaderStatus.Close()
                 MsgBox("The specified password is incorrect.  Provide correct password and try again.", MsgBoxStyle.Information, "IntegriSign")
                 txtPassword.Text = vbNullString
                 txtPassword.Focus()
                 Exit Sub
             End If
         Else
+            dataReaderStatus.Close()
             MsgBox("The specified user does not exist.  Enter correct user credentials and try again.", MsgBoxStyle.Information, "IntegriSign")
             txtLoginName.Text = vbNullString
             txtPassword.Text = vbNullString
@@ -51,12 +53,14 @@ Friend Class frmLogin
         ' add this user to the active user list
         strLoggedInUser = Trim(txtLoginName.Text)
         If Convert.ToInt32(dataReaderStatus.Item("User_Type")) = 2 Then
+            dataReaderStatus.Close()
             Me.Visible = False
             Dim AdminForm As New frmAdmin()
             Call AdminForm.ShowDialog()
             Me.Close()
             Exit Sub
         End If
+        dataReaderStatus.Close()
         Me.Visible = False
         Dim MDIMain As New frmUserInfo
         MDIMain.ShowDialog()
