@@ -23,6 +23,7 @@ Friend Class frmAdmin
 		Me.Visible = False
         Dim frm As New frmCreateLogin
         frm.ShowDialog()
+        frm.Dispose()
         ' ShowDialog blocks until the login form closes, and then this form closes too.
         Me.Close()
     End Sub
