@@ -46,8 +46,8 @@ Friend Class frmCreateLogin
                    MsgBoxStyle.Information, "IntegriSign")
         End If
         Me.Visible = False
-        Dim MyMessageBox As New frmAdmin
-        MyMessageBox.ShowDialog()
+        Dim AdminForm As New frmAdmin
+        AdminForm.ShowDialog()
         Me.Close()
         Exit Sub
 cmd_Err:

@@ -27,11 +27,11 @@ Friend Class frmLogin
 
         'If the username or the password have invalid values specified then, display a message and ask the user to provide
         'valid values.
-        Dim strValidUserQuery As New OleDb.OleDbCommand("Select * from Login where Login_ID = ?", myAccessConnection)
-        strValidUserQuery.Parameters.AddWithValue("?", txtLoginName.Text.Trim())
-        strValidUserQuery.CommandType = CommandType.Text
+        Dim validUserQuery As New OleDb.OleDbCommand("Select * from Login where Login_ID = ?", myAccessConnection)
+        validUserQuery.Parameters.AddWithValue("?", txtLoginName.Text.Trim())
+        validUserQuery.CommandType = CommandType.Text
         Dim dataReaderStatus As OleDb.OleDbDataReader
-        dataReaderStatus = strValidUserQuery.ExecuteReader()
+        dataReaderStatus = validUserQuery.ExecuteReader()
         If dataReaderStatus.HasRows() Then
             Call dataReaderStatus.Read()
             If dataReaderStatus.Item("Password").ToString() <> Trim(txtPassword.Text) Then
@@ -62,8 +62,8 @@ Friend Class frmLogin
         End If
         dataReaderStatus.Close()
         Me.Visible = False
-        Dim MDIMain As New frmUserInfo
-        MDIMain.ShowDialog()
+        Dim UserInfoForm As New frmUserInfo
+        UserInfoForm.ShowDialog()
         Me.Close()
 
     End Sub
