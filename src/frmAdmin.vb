@@ -29,7 +29,6 @@ Friend Class frmAdmin
     End Sub
 
 	Private Sub frmAdmin_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-		Dim strUser As String
 		Me.Text = "Welcome " & strLoggedInUser
 		cmbUsers.Items.Add("---Choose One---")
 		Dim aCmd As New System.Data.OleDb.OleDbCommand("Select * from UserInformation", myAccessConnection)
@@ -37,8 +36,7 @@ Friend Class frmAdmin
 		Dim objUsers As OleDbDataReader = aCmd.ExecuteReader()
 		If objUsers.HasRows = True Then
 			Do While objUsers.Read()
-                strUser = objUsers("UserName").ToString()
-                cmbUsers.Items.Add(strUser)
+                cmbUsers.Items.Add(objUsers("UserName").ToString())
 			Loop
 		End If
 		objUsers.Close()
@@ -63,9 +61,7 @@ Friend Class frmAdmin
             lblSSN.Text = Nothing & userDetails("SSN").ToString
             lbleMail.Text = Nothing & userDetails("eMail").ToString
             lblPhoneNo.Text = Nothing & userDetails("Phone").ToString
-			Dim strAddress As String
-            strAddress = Nothing & userDetails("Address1").ToString & vbCrLf & userDetails("Address2").ToString
-			lblAddress.Text = strAddress
+			lblAddress.Text = Nothing & userDetails("Address1").ToString & vbCrLf & userDetails("Address2").ToString
             lblCreditCardNo.Text = Nothing & userDetails("CreditCardNo").ToString
             lblExpirationDate.Text = Nothing & userDetails("ExpirationDate").ToString
             IntegriSign1.OpenSign(userDetails("SignatureData").ToString)

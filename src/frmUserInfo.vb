@@ -103,8 +103,7 @@ Friend Class frmUserInfo
             sqlCommand.Parameters.AddWithValue("@Country", Trim(txtCountry.Text))
             sqlCommand.Parameters.AddWithValue("@CreditCardNo", Trim(txtCreditCardNo.Text))
             sqlCommand.Parameters.AddWithValue("@ExpirationDate", Trim(txtExpiryDate.Text))
-            Dim sign As String = IntegriSign1.GetSignData
-            sqlCommand.Parameters.AddWithValue("@SignatureData", sign)
+            sqlCommand.Parameters.AddWithValue("@SignatureData", strSignData)
             ' The insert and update branches use the same bitmap size and format, so every stored
             ' image has the same layout.
             bytImageData = IntegriSign1.GetImageBytes(213, 83, eSign3.FILETYPE.FILETYPE_BMP, 100) 'save in binary array
@@ -146,8 +145,7 @@ Friend Class frmUserInfo
             sqlCommand.Parameters.AddWithValue("@Country", Trim(txtCountry.Text))
             sqlCommand.Parameters.AddWithValue("@CreditCardNo", Trim(txtCreditCardNo.Text))
             sqlCommand.Parameters.AddWithValue("@ExpirationDate", Trim(txtExpiryDate.Text))
-            Dim sign As String = IntegriSign1.GetSignData
-            sqlCommand.Parameters.AddWithValue("@SignatureData", sign)
+            sqlCommand.Parameters.AddWithValue("@SignatureData", strSignData)
             bytImageData = IntegriSign1.GetImageBytes(213, 83, eSign3.FILETYPE.FILETYPE_BMP, 100) 'save in binary array
             sqlCommand.Parameters.AddWithValue("@SignatureImageBinary", bytImageData)
 
