@@ -58,12 +58,12 @@ Friend Class frmAdmin
 			' Only the first matching row is read, so duplicate user names show the first.
 			userDetails.Read()
 			lblName.Text = strName
-            lblSSN.Text = Nothing & userDetails("SSN").ToString
-            lbleMail.Text = Nothing & userDetails("eMail").ToString
-            lblPhoneNo.Text = Nothing & userDetails("Phone").ToString
-			lblAddress.Text = Nothing & userDetails("Address1").ToString & vbCrLf & userDetails("Address2").ToString
-            lblCreditCardNo.Text = Nothing & userDetails("CreditCardNo").ToString
-            lblExpirationDate.Text = Nothing & userDetails("ExpirationDate").ToString
+            lblSSN.Text = userDetails("SSN").ToString
+            lbleMail.Text = userDetails("eMail").ToString
+            lblPhoneNo.Text = userDetails("Phone").ToString
+			lblAddress.Text = userDetails("Address1").ToString & vbCrLf & userDetails("Address2").ToString
+            lblCreditCardNo.Text = userDetails("CreditCardNo").ToString
+            lblExpirationDate.Text = userDetails("ExpirationDate").ToString
             IntegriSign1.OpenSign(userDetails("SignatureData").ToString)
             bytSignatureImageBinary = userDetails("SignatureImageBinary")
             Dim stmSignature As New MemoryStream(bytSignatureImageBinary.Length)

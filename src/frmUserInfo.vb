@@ -205,18 +205,18 @@ Friend Class frmUserInfo
             sdr.Read()
             ' A DBNull column's ToString gives an empty string, so null columns show as blank
             ' boxes.
-            txtName.Text = Nothing & sdr.Item("UserName").ToString
-            txtSSN.Text = Nothing & sdr.Item("SSN").ToString
-            txteMail.Text = Nothing & sdr.Item("eMail").ToString
-            txtPhoneNo.Text = Nothing & sdr.Item("Phone").ToString
-            txtAddress1.Text = Nothing & sdr.Item("Address1").ToString
-            txtAddress2.Text = Nothing & sdr.Item("Address2").ToString
-            txtCreditCardNo.Text = Nothing & sdr.Item("CreditCardNo").ToString
-            txtExpiryDate.Text = Nothing & sdr.Item("ExpirationDate").ToString
-            txtCity.Text = Nothing & sdr.Item("City").ToString
-            txtState.Text = Nothing & sdr.Item("State").ToString
-            txtZip.Text = Nothing & sdr.Item("Zip").ToString
-            txtCountry.Text = Nothing & sdr.Item("Country").ToString
+            txtName.Text = sdr.Item("UserName").ToString
+            txtSSN.Text = sdr.Item("SSN").ToString
+            txteMail.Text = sdr.Item("eMail").ToString
+            txtPhoneNo.Text = sdr.Item("Phone").ToString
+            txtAddress1.Text = sdr.Item("Address1").ToString
+            txtAddress2.Text = sdr.Item("Address2").ToString
+            txtCreditCardNo.Text = sdr.Item("CreditCardNo").ToString
+            txtExpiryDate.Text = sdr.Item("ExpirationDate").ToString
+            txtCity.Text = sdr.Item("City").ToString
+            txtState.Text = sdr.Item("State").ToString
+            txtZip.Text = sdr.Item("Zip").ToString
+            txtCountry.Text = sdr.Item("Country").ToString
             ' The stored signature data is loaded back into the pad so an existing user sees their
             ' earlier signature.
             IntegriSign1.OpenSign(sdr.Item("SignatureData").ToString)
